@@ -1,6 +1,6 @@
 Public Class PrireZaDemoForm
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PrireZaDemoForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         StartAnimation()
         Me.ShowInTaskbar = False
     End Sub
