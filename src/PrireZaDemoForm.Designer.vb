@@ -20,7 +20,7 @@ Partial Class PrireZaDemoForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PrireZaDemoForm))
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.yearLabel = New System.Windows.Forms.Label
         Me.rie = New System.Windows.Forms.PictureBox
         Me.logo = New System.Windows.Forms.PictureBox
         Me.logo7 = New System.Windows.Forms.PictureBox
@@ -45,19 +45,19 @@ Partial Class PrireZaDemoForm
         CType(Me.rie1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Label1
+        'yearLabel
         '
-        Me.Label1.BackColor = System.Drawing.Color.Black
-        Me.Label1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.Label1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Label1.Location = New System.Drawing.Point(212, 60)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(55, 28)
-        Me.Label1.TabIndex = 17
-        Me.Label1.Text = "2006"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Label1.Visible = False
+        Me.yearLabel.BackColor = System.Drawing.Color.Black
+        Me.yearLabel.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.yearLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.yearLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.yearLabel.Location = New System.Drawing.Point(212, 60)
+        Me.yearLabel.Name = "yearLabel"
+        Me.yearLabel.Size = New System.Drawing.Size(55, 28)
+        Me.yearLabel.TabIndex = 17
+        Me.yearLabel.Text = "2006"
+        Me.yearLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.yearLabel.Visible = False
         '
         'rie
         '
@@ -171,7 +171,7 @@ Partial Class PrireZaDemoForm
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(322, 100)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.yearLabel)
         Me.Controls.Add(Me.rie)
         Me.Controls.Add(Me.logo)
         Me.Controls.Add(Me.logo7)
@@ -221,6 +221,6 @@ Partial Class PrireZaDemoForm
     Friend WithEvents logo7 As System.Windows.Forms.PictureBox
     Friend WithEvents rie As System.Windows.Forms.PictureBox
     Friend WithEvents logo As System.Windows.Forms.PictureBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents yearLabel As System.Windows.Forms.Label
 
 End Class

@@ -9,7 +9,7 @@ Public Class PrireZaDemoForm
     ''' Call before the form is first shown, since Load runs the whole animation.
     ''' </summary>
     Public Sub SetYear(ByVal Y As Integer)
-        Label1.Text = Y
+        yearLabel.Text = Y
     End Sub
 
     Public Sub StartAnimation()
@@ -97,7 +97,7 @@ Public Class PrireZaDemoForm
         Application.DoEvents()
         Threading.Thread.Sleep(800)
         rie.Image = rie8.Image
-        Label1.Visible = True
+        yearLabel.Visible = True
 
         Application.DoEvents()
         Threading.Thread.Sleep(1500)

@@ -15,7 +15,7 @@ Public Class PrireZaTests
             Assert.Same(demo.rie8.Image, demo.rie.Image)
             Assert.Same(demo.logo7.Image, demo.logo.Image)
             Assert.Equal(Drawing.Color.Azure, demo.logo.BackColor)
-            Assert.True(demo.Label1.Visible)
+            Assert.True(demo.yearLabel.Visible)
             Assert.Equal(0.0, demo.Opacity)
         End Using
     End Sub
@@ -25,7 +25,7 @@ Public Class PrireZaTests
         Using demo As New PrireZaDemoForm
             demo.SetYear(2026)
             demo.Show()
-            Assert.Equal("2026", demo.Label1.Text)
+            Assert.Equal("2026", demo.yearLabel.Text)
         End Using
     End Sub
 
